@@ -91,7 +91,7 @@ Public Class Form1
 
         rdDate = Today
         ' Day is 1 to 31, inside the range of maxverse, so day 31 reads "v31.txt".
-        intDate = Day(rdDate)
+        intDate = DateAndTime.Day(rdDate)
         ' based on day of month, get appropriate passage
         DisplayVerse.ID = "v" & intDate & ".txt"
 

@@ -5,7 +5,7 @@ Public Class clsPassage
 	Private m_strContent As String
 
 	Private m_str_fName As String
-    Private fpath As String = "C:\Program Files\PrinoRex DailyVerse\"
+    Private fpath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
 
     Public ReadOnly Property Content() As String
         Get

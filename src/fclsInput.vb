@@ -29,6 +29,7 @@ Public Class fclsInput
         objPassage.ID = ObjOpen
         TextBox1.Text = objPassage.Content
         Changed = False
+        CreateToolTips()
     End Sub
 
     Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
