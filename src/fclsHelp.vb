@@ -39,9 +39,9 @@ Public Class fclsHelp
     End Sub
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
-        ' The link is raised first, then Label5.
-        LinkLabel1.BringToFront()
+        ' Label5 is raised first, then the link, so the link stays on top and clickable.
         Label5.BringToFront()
+        LinkLabel1.BringToFront()
     End Sub
 
     ''' <summary>

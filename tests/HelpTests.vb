@@ -29,7 +29,7 @@ Public Class HelpTests
             Click(help.Label4)
             Assert.Equal({0, 1}, {place(help.linkPrinoRex), place(help.Label4)})
             Click(help.Label5)
-            Assert.Equal({0, 1}, {place(help.Label5), place(help.LinkLabel1)})
+            Assert.Equal({0, 1}, {place(help.LinkLabel1), place(help.Label5)})
         End Using
     End Sub
 
