@@ -149,9 +149,9 @@ Public Class Form1
 
     Private Sub mnuHelpAbt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpAbt.Click
         'To show help screen
-        Dim frmLst As New fclsHelp
-        frmLst.ShowDialog()
-        frmLst.Dispose()
+        Dim frmHelp As New fclsHelp
+        frmHelp.ShowDialog()
+        frmHelp.Dispose()
 
     End Sub
 
