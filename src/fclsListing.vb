@@ -198,14 +198,13 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold1.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         ' The file to open is set on fclsInput itself, not on frmInp, and it must be set before
         ' ShowDialog.
         fclsInput.ObjOpen = lbl_of_hold1.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             ' The label text is the ID written by display, so this reads the passage that was just
             ' edited. The box is refreshed only when Changed comes back True.
@@ -217,12 +216,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold3.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold3.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold3.Text
             TextBox3.Text = x.Content
@@ -232,12 +230,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold5.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold5.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold5.Text
             TextBox5.Text = x.Content
@@ -247,12 +244,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold8.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold8.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold8.Text
             TextBox8.Text = x.Content
@@ -262,12 +258,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold4.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold4.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold4.Text
             TextBox4.Text = x.Content
@@ -277,12 +272,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold6.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold6.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold6.Text
             TextBox6.Text = x.Content
@@ -292,12 +286,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold2.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold2.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold2.Text
             TextBox2.Text = x.Content
@@ -308,12 +301,11 @@ Public Class fclsListing
     End Sub
 
     Private Sub lbl_of_hold7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_of_hold7.Click
-        Dim okChange As Boolean = True
         Dim frmInp As New fclsInput
 
         fclsInput.ObjOpen = lbl_of_hold7.Text
         frmInp.ShowDialog()
-        If fclsInput.Changed = okChange Then
+        If fclsInput.Changed Then
             Dim x As New clsPassage
             x.ID = lbl_of_hold7.Text
             TextBox7.Text = x.Content
