@@ -85,13 +85,11 @@ Public Class Form1
 
     Private Sub TodayV()
         'Uses today's date's day component to get the passage for today
-        Dim rdDate As Date
         Dim intDate As Integer
 
 
-        rdDate = Today
         ' Day is 1 to 31, inside the range of maxverse, so day 31 reads "v31.txt".
-        intDate = DateAndTime.Day(rdDate)
+        intDate = DateAndTime.Day(Today)
         ' based on day of month, get appropriate passage
         DisplayVerse.ID = "v" & intDate & ".txt"
 
